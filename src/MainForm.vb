@@ -124,7 +124,6 @@ Partial Public Class MainForm
 #End Region
 #Region "常量定义"
     'Gaussian
-    Private Const t_Pi_In_255 As Double = 0.012319971190548208 '幻数表
     Private Const t_Pi_In_275 As Double = 0.011423973285781066 '幻数表
     Private Const t_Pi_In_295 As Double = 0.010649466622338281
     'USM
