@@ -591,7 +591,7 @@ Partial Public Class MainForm
             Dim i As Integer
             Dim FNI As T_FileNameInfo
             Dim FileExt As String
-            Dim File As String
+            Dim File As String = ""
             ' Only the first file with a supported extension is opened; setting i to files.Length
             ' ends the loop.
             For i = 0 To files.Length - 1

@@ -13,12 +13,12 @@ Public Class StartTests
     Friend Shared Function StartProgram(ByVal ParamArray Args() As String) As MainForm
         Dim Splash As StartForm = Nothing
         Dim Main As MainForm = Nothing
-        Answering(Sub(Box) If TypeOf Box Is RegForm Then Box.DialogResult = DialogResult.Cancel,
+        Answering(Nothing,
             Sub()
                 Splash = New StartForm(Args)
                 Splash.Show()
-                WaitFor(Function() CType(GetMember(Splash, "MainForm"), MainForm) IsNot Nothing AndAlso CType(GetMember(Splash, "MainForm"), MainForm).Visible)
-                Main = CType(GetMember(Splash, "MainForm"), MainForm)
+                WaitFor(Function() GetMember(Of MainForm)(Splash, "MainForm") IsNot Nothing AndAlso GetMember(Of MainForm)(Splash, "MainForm").Visible)
+                Main = GetMember(Of MainForm)(Splash, "MainForm")
             End Sub)
         Return Main
     End Function
@@ -27,7 +27,7 @@ Public Class StartTests
     Public Sub StartShowsTheMainWindowUnactivated()
         WriteRegistryKey("UISetting", "UILanguage", "en")
         Dim Main As MainForm = StartProgram()
-        Assert.False(CBool(GetMember(Main, "IsActived")))
+        Assert.False(GetMember(Of Boolean)(Main, "IsActived"))
         Assert.Equal(UIText("MainFormTitle") & " (" & UIText("T_NotActived") & ")", Main.Text)
         Main.Hide()
     End Sub

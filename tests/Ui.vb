@@ -7,17 +7,18 @@ Imports System.Resources
 Public Module Ui
     Private Const Members As BindingFlags = BindingFlags.Instance Or BindingFlags.NonPublic Or BindingFlags.Public
 
-    Public Function GetMember(ByVal Target As Object, ByVal Name As String) As Object
-        Return Target.GetType().GetField(Name, Members).GetValue(Target)
+    ''' <summary>
+    ''' A field, or the property Visual Basic makes of a WithEvents field.
+    ''' </summary>
+    Public Function GetMember(Of T)(ByVal Target As Object, ByVal Name As String) As T
+        Dim Field As FieldInfo = Target.GetType().GetField(Name, Members)
+        If Field IsNot Nothing Then Return CType(Field.GetValue(Target), T)
+        Return CType(Target.GetType().GetProperty(Name, Members).GetValue(Target), T)
     End Function
 
     Public Sub SetMember(ByVal Target As Object, ByVal Name As String, ByVal Value As Object)
         Target.GetType().GetField(Name, Members).SetValue(Target, Value)
     End Sub
-
-    Public Function Control(Of T)(ByVal Target As Object, ByVal Name As String) As T
-        Return CType(Target.GetType().GetProperty(Name, Members).GetValue(Target), T)
-    End Function
 
     Public Function Run(ByVal Target As Object, ByVal Name As String, ParamArray Args() As Object) As Object
         Return Target.GetType().GetMethod(Name, Members).Invoke(Target, Args)
@@ -28,8 +29,8 @@ Public Module Ui
     End Function
 
     ''' <summary>
-    ''' Runs Action while a timer hands every other form that opens to Answer, once; a form Answer
-    ''' leaves open is closed with Cancel. Gives the text each form showed: its caption and the
+    ''' Runs Action while a timer hands every modal form that opens to Answer, once, or cancels it
+    ''' where there is no Answer. Gives the text each form showed: its caption and the
     ''' strings it holds, so a message box's message is there too.
     ''' </summary>
     Public Function Answering(ByVal Answer As Action(Of Form), ByVal Action As Action) As List(Of String)
@@ -39,15 +40,20 @@ Public Module Ui
         AddHandler Timer.Tick,
             Sub()
                 For Each Box As Form In Application.OpenForms.Cast(Of Form).ToList()
-                    If Before.Contains(Box) OrElse Not Box.Visible Then Continue For
+                    If Before.Contains(Box) OrElse Not Box.Visible OrElse Not Box.Modal Then Continue For
                     Before.Add(Box)
                     Dim Text As String = Box.Text
                     For Each Field As FieldInfo In Box.GetType().GetFields(Members)
                         If Field.FieldType Is GetType(String) Then Text &= vbLf & CStr(Field.GetValue(Box))
                     Next
                     Seen.Add(Text)
-                    If Answer IsNot Nothing Then Answer(Box)
-                    If Box.DialogResult = DialogResult.None Then Box.DialogResult = DialogResult.Cancel
+                    If Answer IsNot Nothing Then
+                        Answer(Box)
+                    ElseIf Box.CancelButton IsNot Nothing Then
+                        Box.CancelButton.PerformClick()
+                    Else
+                        Box.Close()
+                    End If
                 Next
             End Sub
         Timer.Start()
