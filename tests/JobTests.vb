@@ -214,4 +214,44 @@ Public Class JobTests
         Assert.Contains("Face-Jalratra" & vbCrLf & "Version ", About.LabelAbout.Text)
         Main.Hide()
     End Sub
+    ''' <summary>
+    ''' Runs this test again in a new runner process, in the given mode, with the same registry.
+    ''' </summary>
+    Private Shared Function RunChild(ByVal Mode As String) As String
+        Dim Child As New ProcessStartInfo("mono", String.Format("""{0}"" ""{1}"" -noshadow -method {2}",
+            Environment.GetCommandLineArgs()(0), GetType(JobTests).Assembly.Location,
+            "Face_Jalratra.Tests.JobTests.ExitStoresTheWindowAndFoldersForTheNextStart"))
+        Child.UseShellExecute = False
+        Child.RedirectStandardOutput = True
+        Child.EnvironmentVariables("FACE_JALRATRA_CHILD") = Mode
+        Using Runner As Process = Process.Start(Child)
+            Dim Output As String = Runner.StandardOutput.ReadToEnd()
+            Runner.WaitForExit()
+            Return Output
+        End Using
+    End Function
+
+    ''' <summary>
+    ''' MainForm_Closed ends the process, so the exit runs in a child runner, and the next start in
+    ''' another.
+    ''' </summary>
+    <Fact>
+    Public Sub ExitStoresTheWindowAndFoldersForTheNextStart()
+        Select Case Environment.GetEnvironmentVariable("FACE_JALRATRA_CHILD")
+            Case "exit"
+                Dim Main As MainForm = Open(500, 400)
+                SetMember(Main, "OpenFilePath", "/tmp/photos")
+                Main.Size = New Size(700, 600)
+                Answering(Sub(Box)
+                              Console.WriteLine("ASKED " & Box.Text)
+                              Box.Close()
+                          End Sub, Sub() Press(Main, Keys.Control Or Keys.X))
+            Case "start"
+                Dim Main As New MainForm
+                Console.WriteLine("STARTED " & Main.Size.ToString() & " " & GetMember(Of String)(Main, "OpenFilePath"))
+            Case Else
+                Assert.Contains("ASKED " & UIText("MainFormActiveBoxTitle"), RunChild("exit"))
+                Assert.Contains("STARTED {Width=700, Height=600} /tmp/photos", RunChild("start"))
+        End Select
+    End Sub
 End Class
