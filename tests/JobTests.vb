@@ -21,6 +21,8 @@ Public Class JobTests
 
     Friend Shared Function Open(ByVal Width As Integer, ByVal Height As Integer) As MainForm
         WriteRegistryKey("UISetting", "UILanguage", "en")
+        WriteRegistryKey("UISetting", "WindowWidth", Nothing)
+        WriteRegistryKey("UISetting", "WindowHeight", Nothing)
         Return StartTests.StartProgram(Portrait(Width, Height))
     End Function
 

@@ -75,13 +75,13 @@ Public Class ModuleTests
 
     <Fact>
     Public Sub RegistryGivesTheDefaultUntilAValueIsStored()
-        Assert.Equal(2, ReadRegistryKey("UISetting", "WindowState", 2))
-        Assert.Null(ReadRegistryKey("FilePath", "OpenFilePath", Nothing))
-        WriteRegistryKey("UISetting", "WindowState", 0)
-        WriteRegistryKey("FilePath", "OpenFilePath", "/tmp/photos")
-        Assert.Equal(0, ReadRegistryKey("UISetting", "WindowState", 2))
-        Assert.Equal("/tmp/photos", CStr(ReadRegistryKey("FilePath", "OpenFilePath", Nothing)))
-        WriteRegistryKey("FilePath", "OpenFilePath", Nothing)
-        Assert.Null(ReadRegistryKey("FilePath", "OpenFilePath", Nothing))
+        Assert.Equal(2, ReadRegistryKey("RoundTrip", "State", 2))
+        Assert.Null(ReadRegistryKey("RoundTrip", "Folder", Nothing))
+        WriteRegistryKey("RoundTrip", "State", 0)
+        WriteRegistryKey("RoundTrip", "Folder", "/tmp/photos")
+        Assert.Equal(0, ReadRegistryKey("RoundTrip", "State", 2))
+        Assert.Equal("/tmp/photos", CStr(ReadRegistryKey("RoundTrip", "Folder", Nothing)))
+        WriteRegistryKey("RoundTrip", "Folder", Nothing)
+        Assert.Null(ReadRegistryKey("RoundTrip", "Folder", Nothing))
     End Sub
 End Class
