@@ -497,4 +497,15 @@ Partial Public Class MainForm
         ButtonZoomOut.Enabled = PictureBoxMain.Width > 200 And PictureBoxMain.Height > 200 And GroupBox1.Enabled
         ButtonZoomIn.Enabled = PictureBoxMain.Width < 5000 And PictureBoxMain.Height < 5000 And GroupBox1.Enabled
     End Sub
+
+    ''' <summary>
+    ''' Under Mono a box moved inside its own SizeChanged handler goes back to where its resize
+    ''' began once the resize is done, so the centring runs once more after it.
+    ''' </summary>
+    Private Sub PictureBoxMain_SizeChangedDone(ByVal sender As Object, ByVal e As System.EventArgs) Handles PictureBoxMain.SizeChanged
+        If IsHandleCreated Then BeginInvoke(New MethodInvoker(Sub()
+                                                                  PictureBoxMain.Left += 1
+                                                                  PictureBoxMain_SizeChanged(sender, e)
+                                                              End Sub))
+    End Sub
 End Class

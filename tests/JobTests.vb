@@ -33,6 +33,8 @@ Public Class JobTests
         Dim Box As PictureBox = GetMember(Of PictureBox)(Main, "PictureBoxMain")
         Assert.StartsWith("portrait_900x700.jpg  -  ", Main.Text)
         Assert.Equal("50%", GetMember(Of Label)(Main, "LabelZoom").Text)
+        Dim Settled As DateTime = Now.AddSeconds(1)
+        WaitFor(Function() Now > Settled)
         Assert.Equal(New Size(450, 350), Box.Size)
         Assert.True(Panel1.ClientRectangle.Contains(Box.Bounds))
         Assert.NotNull(GetMember(Of PictureBox)(Main, "PictureBoxThumbnail").Image)
