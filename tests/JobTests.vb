@@ -42,11 +42,6 @@ Public Class JobTests
         Main.Hide()
     End Sub
 
-    Private Shared Function Picture(ByVal Main As MainForm, ByVal Name As String) As Image
-        Dim State As Object = GetMember(Of Object)(Main, "P_image")
-        Return CType(State.GetType().GetField(Name).GetValue(State), Image)
-    End Function
-
     Private Shared Function State(Of T)(ByVal Main As MainForm, ByVal Name As String) As T
         Dim Image As Object = GetMember(Of Object)(Main, "P_image")
         Return CType(Image.GetType().GetField(Name).GetValue(Image), T)
@@ -98,9 +93,9 @@ Public Class JobTests
         Assert.Equal(1, Sizes.SelectedIndex)
         GetMember(Of TrackBar)(Main, "TrackBarSkinLevel").Value = 9
         Press(Main, Keys.Control Or Keys.A)
-        Dim Result As Bitmap = CType(Picture(Main, "ImageOut"), Bitmap)
+        Dim Result As Bitmap = State(Of Bitmap)(Main, "ImageOut")
         Assert.Equal(New Size(640, 498), Result.Size)
-        Dim Source As Bitmap = CType(Picture(Main, "ImageSourceSmall"), Bitmap)
+        Dim Source As Bitmap = State(Of Bitmap)(Main, "ImageSourceSmall")
         Assert.True(Result.GetPixel(320, 249).GetBrightness() > Source.GetPixel(320, 249).GetBrightness() + 0.03)
         Assert.Equal(Source.GetPixel(20, 20).ToArgb(), Result.GetPixel(20, 20).ToArgb())
         Assert.Equal(Color.FromArgb(51, 77, 77), GetMember(Of Button)(Main, "ButtonApply").BackColor)
@@ -129,13 +124,13 @@ Public Class JobTests
         Dim Box As PictureBox = GetMember(Of PictureBox)(Main, "PictureBoxMain")
         GetMember(Of Button)(Main, "ButtonApply").PerformClick()
         Run(Main, "ButtonView_MouseDown", Main, Mouse(MouseButtons.Left))
-        Assert.Same(Picture(Main, "ImageSourceSmall"), Box.Image)
+        Assert.Same(State(Of Image)(Main, "ImageSourceSmall"), Box.Image)
         Run(Main, "ButtonView_MouseUp", Main, Mouse(MouseButtons.Left))
-        Assert.Same(Picture(Main, "ImageOut"), Box.Image)
+        Assert.Same(State(Of Image)(Main, "ImageOut"), Box.Image)
         Run(Main, "MainForm_KeyDown", Main, New KeyEventArgs(Keys.Decimal))
-        Assert.Same(Picture(Main, "ImageSourceSmall"), Box.Image)
+        Assert.Same(State(Of Image)(Main, "ImageSourceSmall"), Box.Image)
         Run(Main, "MainForm_KeyUp", Main, New KeyEventArgs(Keys.Decimal))
-        Assert.Same(Picture(Main, "ImageOut"), Box.Image)
+        Assert.Same(State(Of Image)(Main, "ImageOut"), Box.Image)
         Main.Hide()
     End Sub
 
@@ -148,10 +143,10 @@ Public Class JobTests
         Next
         SetMember(Main, "P_image", Image)
         GetMember(Of Button)(Main, "ButtonRotateR").PerformClick()
-        Assert.Equal(New Size(400, 500), Picture(Main, "ImageOut").Size)
+        Assert.Equal(New Size(400, 500), State(Of Image)(Main, "ImageOut").Size)
         Assert.Equal({300, 450, 100, 300}, {State(Of Integer)(Main, "Cropa1"), State(Of Integer)(Main, "Cropa2"), State(Of Integer)(Main, "Cropb1"), State(Of Integer)(Main, "Cropb2")})
         Press(Main, Keys.Control Or Keys.L)
-        Assert.Equal(New Size(500, 400), Picture(Main, "ImageOut").Size)
+        Assert.Equal(New Size(500, 400), State(Of Image)(Main, "ImageOut").Size)
         Assert.Equal({100, 300, 50, 200}, {State(Of Integer)(Main, "Cropa1"), State(Of Integer)(Main, "Cropa2"), State(Of Integer)(Main, "Cropb1"), State(Of Integer)(Main, "Cropb2")})
         Main.Hide()
     End Sub
@@ -159,15 +154,15 @@ Public Class JobTests
     <Fact>
     Public Sub CropGivesTheChosenFrameAndCancelKeepsThePicture()
         Dim Main As MainForm = Open(900, 700)
-        Dim Before As Image = Picture(Main, "ImageOut")
+        Dim Before As Image = State(Of Image)(Main, "ImageOut")
         Answering(Nothing, Sub() GetMember(Of Button)(Main, "ButtonCrop").PerformClick())
-        Assert.Same(Before, Picture(Main, "ImageOut"))
+        Assert.Same(Before, State(Of Image)(Main, "ImageOut"))
         Answering(Sub(Box)
                       Dim Crop As CropForm = CType(Box, CropForm)
                       Crop.ComboBoxSize.SelectedIndex = 1
                       Crop.ButtonOK.PerformClick()
                   End Sub, Sub() GetMember(Of Button)(Main, "ButtonCrop").PerformClick())
-        Dim Cropped As Image = Picture(Main, "ImageOut")
+        Dim Cropped As Image = State(Of Image)(Main, "ImageOut")
         Assert.True(State(Of Boolean)(Main, "Croped"))
         Assert.InRange(Cropped.Width, 380, 395)
         Assert.InRange(Cropped.Height - Cropped.Width, -2, 2)
