@@ -187,8 +187,9 @@ Partial Public Class MainForm
         Catch ex As Exception
             ReDim P_image.PropertyItems(0)
         End Try
-        ' ImageOut gets its own copy so the loaded bitmap can be disposed here.
-        P_image.ImageOut = CType(bm.Clone(), Image)
+        ' ImageOut gets its own copy so the loaded bitmap can be disposed here. A new bitmap rather
+        ' than a clone: Mono does not draw a clone of the file's bitmap at 100 %.
+        P_image.ImageOut = New Bitmap(bm)
         bm.Dispose()
         bm = Nothing
 
