@@ -500,7 +500,8 @@ Partial Public Class MainForm
 
     ''' <summary>
     ''' Under Mono a box moved inside its own SizeChanged handler goes back to where its resize
-    ''' began once the resize is done, so the centring runs once more after it.
+    ''' began once the resize is done, so the centring runs once more after it; the one-pixel nudge
+    ''' makes Mono move the window, whose place the form already believes centred.
     ''' </summary>
     Private Sub PictureBoxMain_SizeChangedDone(ByVal sender As Object, ByVal e As System.EventArgs) Handles PictureBoxMain.SizeChanged
         If IsHandleCreated Then BeginInvoke(New MethodInvoker(Sub()
