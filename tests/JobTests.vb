@@ -137,17 +137,19 @@ Public Class JobTests
     <Fact>
     Public Sub RotateTurnsThePictureAndItsCropFrame()
         Dim Main As MainForm = Open(500, 400)
+        Dim Edges() As String = {"Cropa1", "Cropa2", "Cropb1", "Cropb2"}
+        Dim Frame As Func(Of Integer()) = Function() Edges.Select(Function(Edge) State(Of Integer)(Main, Edge)).ToArray()
         Dim Image As ValueType = GetMember(Of ValueType)(Main, "P_image")
-        For Each Edge In {("Cropa1", 100), ("Cropa2", 300), ("Cropb1", 50), ("Cropb2", 200)}
-            Image.GetType().GetField(Edge.Item1).SetValue(Image, Edge.Item2)
+        For Each Edge In Edges.Zip({100, 300, 50, 200}, Function(Name, Value) (Name, Value))
+            Image.GetType().GetField(Edge.Name).SetValue(Image, Edge.Value)
         Next
         SetMember(Main, "P_image", Image)
         GetMember(Of Button)(Main, "ButtonRotateR").PerformClick()
         Assert.Equal(New Size(400, 500), State(Of Image)(Main, "ImageOut").Size)
-        Assert.Equal({300, 450, 100, 300}, {State(Of Integer)(Main, "Cropa1"), State(Of Integer)(Main, "Cropa2"), State(Of Integer)(Main, "Cropb1"), State(Of Integer)(Main, "Cropb2")})
+        Assert.Equal({300, 450, 100, 300}, Frame())
         Press(Main, Keys.Control Or Keys.L)
         Assert.Equal(New Size(500, 400), State(Of Image)(Main, "ImageOut").Size)
-        Assert.Equal({100, 300, 50, 200}, {State(Of Integer)(Main, "Cropa1"), State(Of Integer)(Main, "Cropa2"), State(Of Integer)(Main, "Cropb1"), State(Of Integer)(Main, "Cropb2")})
+        Assert.Equal({100, 300, 50, 200}, Frame())
         Main.Hide()
     End Sub
 
