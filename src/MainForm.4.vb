@@ -57,7 +57,7 @@ Partial Public Class MainForm
                             If ColorArray(c, j) < min Then min = ColorArray(c, j)
                         End If
                     Else
-                        ColorArrayCMP(cmx, cmy) += Abs(ColorArray(p, i))
+                        ColorArrayCMP(cmx, cmy) += ColorArray(p, i)
                         If ColorArray(p, i) > max Then max = ColorArray(p, i)
                         If ColorArray(p, i) < min Then min = ColorArray(p, i)
                         If j > Height Then
@@ -293,6 +293,7 @@ Partial Public Class MainForm
             ' detail against.
             g.DrawImage(BitmapIn, 0, 0, BitmapCMP_Width, BitmapCMP_Height)
             Dim BitmapSource As New Bitmap(BitmapIn.Width, BitmapIn.Height)
+            g.Dispose()
             g = Graphics.FromImage(BitmapSource)
             g.InterpolationMode = InterpolationMode.Bicubic
             g.DrawImage(BitmapCMP, 0, 0, BitmapIn.Width, BitmapIn.Height)
@@ -310,9 +311,11 @@ Partial Public Class MainForm
             Next
             ' Recursion depth is set by FilterLevel alone; a side of 1 pixel stays 1 pixel.
             BitmapCMP = CType(ImageFilter(BitmapCMP.Clone, FilterLevel - 1, BeginLevel, BlurLevel, KeepPoint).Clone, Bitmap)
+            g.Dispose()
             g = Graphics.FromImage(BitmapSource)
             g.InterpolationMode = InterpolationMode.High
             g.DrawImage(BitmapCMP, 0, 0, BitmapIn.Width, BitmapIn.Height)
+            g.Dispose()
             For X = 0 To Width
                 For Y = 0 To Height
                     ColorCMP = BitmapSource.GetPixel(X, Y)
@@ -330,6 +333,8 @@ Partial Public Class MainForm
                     BitmapIn.SetPixel(X, Y, Color.FromArgb(ColorR_CMP(X, Y), ColorG_CMP(X, Y), ColorB_CMP(X, Y)))
                 Next
             Next
+            BitmapSource.Dispose()
+            BitmapCMP.Dispose()
 
         End If
         ' When the smoothing stage does not run, the restored BitmapIn itself is returned.

@@ -81,7 +81,7 @@ Partial Public Class MainForm
     End Sub
 
     Private Sub MainForm_KeyUp(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyEventArgs) Handles Me.KeyUp
-        If (e.KeyCode = Keys.Decimal Or e.KeyCode = Keys.OemQuestion) And ButtonView.Enabled Then
+        If (e.KeyCode = Keys.Decimal Or e.KeyCode = Keys.NumPad5 Or e.KeyCode = Keys.OemQuestion) And ButtonView.Enabled Then
             ButtonView_KeyUp(sender, e)
         End If
     End Sub

@@ -163,7 +163,9 @@ Partial Public Class MainForm
             x2 = CInt((P_image.Cropa2 - System.Math.Floor(0.5 * (500 - OriginWidth))) / OriginWidth * OutImage.Width)
             y1 = CInt((P_image.Cropb1 - System.Math.Floor(0.5 * (500 - OriginHeight))) / OriginHeight * OutImage.Height)
             y2 = CInt((P_image.Cropb2 - System.Math.Floor(0.5 * (500 - OriginHeight))) / OriginHeight * OutImage.Height)
-            OutImage = DalleRo.Face_Jalratra.CropImage(OutImage, x1, x2, y1, y2)
+            Dim FullImage As Image = OutImage
+            OutImage = DalleRo.Face_Jalratra.CropImage(FullImage, x1, x2, y1, y2)
+            FullImage.Dispose()
         End If
 
 
@@ -190,7 +192,7 @@ Partial Public Class MainForm
                 OutImage.SetPropertyItem(SaveExifItem)
                 SaveExifItem.Id = 306
                 ' EXIF DateTime uses colons inside the date part as well as the time part.
-                SaveExifValue = Now.ToString("yyyy:MM:dd HH:mm:ss")
+                SaveExifValue = Now.ToString("yyyy:MM:dd HH:mm:ss", Globalization.CultureInfo.InvariantCulture)
                 SaveExifItem.Value = System.Text.Encoding.UTF8.GetBytes(SaveExifValue)
                 SaveExifItem.Type = 2
                 SaveExifItem.Len = SaveExifItem.Value.Length
@@ -204,9 +206,10 @@ Partial Public Class MainForm
             Next
         End If
 
+        Dim TempFile As System.IO.FileStream = Nothing
         Try
             ' FileMode.Create truncates a file that already exists at this path.
-            Dim TempFile As New System.IO.FileStream(FileName, IO.FileMode.Create)
+            TempFile = New System.IO.FileStream(FileName, IO.FileMode.Create)
 
             Select Case TypeIndex
                 Case 1
@@ -240,6 +243,8 @@ Partial Public Class MainForm
             OutImage.Dispose()
             OutImage = Nothing
         Catch
+            If Not TempFile Is Nothing Then TempFile.Close()
+            OutImage.Dispose()
             MessageBox.Show(UIResMgr.GetString("MainFormSaveErr") & FileName, UIResMgr.GetString("T_Error"), MessageBoxButtons.OK, MessageBoxIcon.Error)
         End Try
     End Sub
@@ -277,6 +282,7 @@ Partial Public Class MainForm
                 x1 = CInt((PictureBoxPerview.Left - PictureBoxMain.Left) / CInt(LabelZoom.Text.Replace("%", "")) * 100 + 1)
                 y1 = CInt((PictureBoxPerview.Top - PictureBoxMain.Top) / CInt(LabelZoom.Text.Replace("%", "")) * 100 + 1)
 
+                If Not P_image.ImageSmall Is Nothing And Not P_image.ImageSmall Is PictureBoxPerview.Image Then P_image.ImageSmall.Dispose()
                 P_image.ImageSmall = DalleRo.Face_Jalratra.CropImage(P_image.ImageSourceSmall, x1, x1 + 198, y1, y1 + 198)
                 PerViewProcess()
             End If
@@ -306,7 +312,9 @@ Partial Public Class MainForm
             End If
 
 
+            Dim PerViewOld As Image = PictureBoxPerview.Image
             PictureBoxPerview.Image = ImageColor(P_image.ImageSmall, myP, False)
+            If Not PerViewOld Is Nothing And Not PerViewOld Is P_image.ImageSmall Then PerViewOld.Dispose()
             LabelProcess.Text = ""
             PictureBoxPerview.Visible = True
             ' Visible is set first so the CheckedChanged handler this raises sees the preview as

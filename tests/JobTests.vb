@@ -131,6 +131,10 @@ Public Class JobTests
         Assert.Same(State(Of Image)(Main, "ImageSourceSmall"), Box.Image)
         Run(Main, "MainForm_KeyUp", Main, New KeyEventArgs(Keys.Decimal))
         Assert.Same(State(Of Image)(Main, "ImageOut"), Box.Image)
+        Run(Main, "MainForm_KeyDown", Main, New KeyEventArgs(Keys.Control Or Keys.NumPad5))
+        Assert.Same(State(Of Image)(Main, "ImageSourceSmall"), Box.Image)
+        Run(Main, "MainForm_KeyUp", Main, New KeyEventArgs(Keys.NumPad5))
+        Assert.Same(State(Of Image)(Main, "ImageOut"), Box.Image)
         Main.Hide()
     End Sub
 
