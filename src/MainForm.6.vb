@@ -329,7 +329,9 @@ Partial Public Class MainForm
             PictureBoxOnDragP = New Point(e.X, e.Y)
             ' The raw crop is shown while dragging; the processed view comes back from PerView on
             ' left MouseUp.
+            Dim PerViewOld As Image = PictureBoxPerview.Image
             PictureBoxPerview.Image = P_image.ImageSmall
+            If Not PerViewOld Is Nothing And Not PerViewOld Is P_image.ImageSmall Then PerViewOld.Dispose()
         End If
         If e.Button = MouseButtons.Right Then
             PictureBoxPerview.Visible = False
