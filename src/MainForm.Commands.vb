@@ -1,7 +1,3 @@
-Imports Spring.Library.DotNetPHP
-Imports CT_Get_Info
-Imports CT_VersionCheck
-Imports CT_Download
 Imports Face_Jalratra.DalleRo
 Imports Face_Jalratra.DalleRo.Face_Jalratra
 

@@ -1,6 +1,6 @@
 Option Strict On
 Option Explicit On 
-#Region "Impots"
+#Region "Imports"
 Imports System.Math
 Imports System.Drawing
 Imports System.Drawing.Drawing2D
