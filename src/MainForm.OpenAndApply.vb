@@ -31,76 +31,74 @@ Partial Public Class MainForm
 #Region "内部子函数"
     Private Sub SetComboBoxResize()
         ComboBoxResize.Items.Clear()
-        Dim Widht, Height As Integer, TimesRatio As Double, TempTemp As Integer
-        Widht = P_image.ImageSource.Width : Height = P_image.ImageSource.Height
-
-        TempTemp = Widht : Height = Height
+        Dim Width, Height As Integer, TimesRatio As Double
+        Width = P_image.ImageSource.Width : Height = P_image.ImageSource.Height
 
         ' Without activation the original size is marked as restricted unless both sides are at
         ' most 640.
-        If IsActived = True Or (Widht < 641 And Height < 641) Then
-            ComboBoxResize.Items.Add(UIResMgr.GetString("MainFormResizeOriginal") & " (" & CInt(TempTemp) & "x" & CInt(Height) & ")")
+        If IsActived = True Or (Width < 641 And Height < 641) Then
+            ComboBoxResize.Items.Add(UIResMgr.GetString("MainFormResizeOriginal") & " (" & Width & "x" & Height & ")")
         Else
-            ComboBoxResize.Items.Add(UIResMgr.GetString("MainFormResizeOriginal") & " (" & CInt(TempTemp) & "x" & CInt(Height) & ") " & UIResMgr.GetString("T_NotActived"))
+            ComboBoxResize.Items.Add(UIResMgr.GetString("MainFormResizeOriginal") & " (" & Width & "x" & Height & ") " & UIResMgr.GetString("T_NotActived"))
         End If
 
         ' Each preset scales the longer side to the preset length. Example: 3000x2000 at 1600
         ' gives a ratio of 0.533 and 1600x1067.
-        If TempTemp > 2560 Or Height > 2560 Then
-            If TempTemp > Height Then
-                TimesRatio = 2560 / TempTemp
+        If Width > 2560 Or Height > 2560 Then
+            If Width > Height Then
+                TimesRatio = 2560 / Width
             Else
                 TimesRatio = 2560 / Height
             End If
             If IsActived = True Then
-                ComboBoxResize.Items.Add(UIResMgr.GetString("MainFormResize5MPixel") & " (" & CInt(TempTemp * TimesRatio) & "x" & CInt(Height * TimesRatio) & ")")
+                ComboBoxResize.Items.Add(UIResMgr.GetString("MainFormResize5MPixel") & " (" & CInt(Width * TimesRatio) & "x" & CInt(Height * TimesRatio) & ")")
             Else
-                ComboBoxResize.Items.Add(UIResMgr.GetString("MainFormResize5MPixel") & " (" & CInt(TempTemp * TimesRatio) & "x" & CInt(Height * TimesRatio) & ") " & UIResMgr.GetString("T_NotActived"))
+                ComboBoxResize.Items.Add(UIResMgr.GetString("MainFormResize5MPixel") & " (" & CInt(Width * TimesRatio) & "x" & CInt(Height * TimesRatio) & ") " & UIResMgr.GetString("T_NotActived"))
             End If
         End If
 
-        If TempTemp > 1600 Or Height > 1600 Then
-            If TempTemp > Height Then
-                TimesRatio = 1600 / TempTemp
+        If Width > 1600 Or Height > 1600 Then
+            If Width > Height Then
+                TimesRatio = 1600 / Width
             Else
                 TimesRatio = 1600 / Height
             End If
             If IsActived = True Then
-                ComboBoxResize.Items.Add(UIResMgr.GetString("MainFormResize3MPixel") & " (" & CInt(TempTemp * TimesRatio) & "x" & CInt(Height * TimesRatio) & ")")
+                ComboBoxResize.Items.Add(UIResMgr.GetString("MainFormResize3MPixel") & " (" & CInt(Width * TimesRatio) & "x" & CInt(Height * TimesRatio) & ")")
             Else
-                ComboBoxResize.Items.Add(UIResMgr.GetString("MainFormResize3MPixel") & " (" & CInt(TempTemp * TimesRatio) & "x" & CInt(Height * TimesRatio) & ") " & UIResMgr.GetString("T_NotActived"))
+                ComboBoxResize.Items.Add(UIResMgr.GetString("MainFormResize3MPixel") & " (" & CInt(Width * TimesRatio) & "x" & CInt(Height * TimesRatio) & ") " & UIResMgr.GetString("T_NotActived"))
             End If
         End If
 
-        If TempTemp > 1280 Or Height > 1280 Then
-            If TempTemp > Height Then
-                TimesRatio = 1280 / TempTemp
+        If Width > 1280 Or Height > 1280 Then
+            If Width > Height Then
+                TimesRatio = 1280 / Width
             Else
                 TimesRatio = 1280 / Height
             End If
             If IsActived = True Then
-                ComboBoxResize.Items.Add(UIResMgr.GetString("MainFormResize1MPixel") & " (" & CInt(TempTemp * TimesRatio) & "x" & CInt(Height * TimesRatio) & ")")
+                ComboBoxResize.Items.Add(UIResMgr.GetString("MainFormResize1MPixel") & " (" & CInt(Width * TimesRatio) & "x" & CInt(Height * TimesRatio) & ")")
             Else
-                ComboBoxResize.Items.Add(UIResMgr.GetString("MainFormResize1MPixel") & " (" & CInt(TempTemp * TimesRatio) & "x" & CInt(Height * TimesRatio) & ") " & UIResMgr.GetString("T_NotActived"))
+                ComboBoxResize.Items.Add(UIResMgr.GetString("MainFormResize1MPixel") & " (" & CInt(Width * TimesRatio) & "x" & CInt(Height * TimesRatio) & ") " & UIResMgr.GetString("T_NotActived"))
             End If
         End If
 
-        If TempTemp > 640 Or Height > 640 Then
-            If TempTemp > Height Then
-                TimesRatio = 640 / TempTemp
+        If Width > 640 Or Height > 640 Then
+            If Width > Height Then
+                TimesRatio = 640 / Width
             Else
                 TimesRatio = 640 / Height
             End If
-            ComboBoxResize.Items.Add(UIResMgr.GetString("MainFormResizeNet") & " (" & CInt(TempTemp * TimesRatio) & "x" & CInt(Height * TimesRatio) & ")")
+            ComboBoxResize.Items.Add(UIResMgr.GetString("MainFormResizeNet") & " (" & CInt(Width * TimesRatio) & "x" & CInt(Height * TimesRatio) & ")")
         End If
 
-        If TempTemp > 400 Or Height > 400 Then
-            If TempTemp > Height Then
-                TimesRatio = 400 / TempTemp
+        If Width > 400 Or Height > 400 Then
+            If Width > Height Then
+                TimesRatio = 400 / Width
             Else
                 TimesRatio = 400 / Height
             End If
-            ComboBoxResize.Items.Add(UIResMgr.GetString("MainFormResizeFile") & " (" & CInt(TempTemp * TimesRatio) & "x" & CInt(Height * TimesRatio) & ")")
+            ComboBoxResize.Items.Add(UIResMgr.GetString("MainFormResizeFile") & " (" & CInt(Width * TimesRatio) & "x" & CInt(Height * TimesRatio) & ")")
         End If
         ' OpenFile keeps ResizeIndex within 0 .. ResizeIndexCount - 1, the same range as the items
         ' added above.
