@@ -213,9 +213,9 @@ Partial Public Class MainForm
 
     Private Sub ButtonRotateR_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ButtonRotateR.Click
         Me.Cursor = Cursors.WaitCursor
-        P_image.ImageOut = Face_Jalratra.DalleRo.ImageRotate(P_image.ImageOut, 90)
-        P_image.ImageSource = Face_Jalratra.DalleRo.ImageRotate(P_image.ImageSource, 90)
-        P_image.ImageSourceSmall = Face_Jalratra.DalleRo.ImageRotate(P_image.ImageSourceSmall, 90)
+        P_image.ImageOut = ImageRotate(P_image.ImageOut, 90)
+        P_image.ImageSource = ImageRotate(P_image.ImageSource, 90)
+        P_image.ImageSourceSmall = ImageRotate(P_image.ImageSourceSmall, 90)
         PictureBoxMain.Image = P_image.ImageOut
         P_image.Rotate += 90
         If P_image.Rotate >= 360 Then P_image.Rotate -= 360
@@ -238,9 +238,9 @@ Partial Public Class MainForm
 
     Private Sub ButtonRotateL_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ButtonRotateL.Click
         Me.Cursor = Cursors.WaitCursor
-        P_image.ImageOut = Face_Jalratra.DalleRo.ImageRotate(P_image.ImageOut, 270)
-        P_image.ImageSource = Face_Jalratra.DalleRo.ImageRotate(P_image.ImageSource, 270)
-        P_image.ImageSourceSmall = Face_Jalratra.DalleRo.ImageRotate(P_image.ImageSourceSmall, 270)
+        P_image.ImageOut = ImageRotate(P_image.ImageOut, 270)
+        P_image.ImageSource = ImageRotate(P_image.ImageSource, 270)
+        P_image.ImageSourceSmall = ImageRotate(P_image.ImageSourceSmall, 270)
         PictureBoxMain.Image = P_image.ImageOut
         P_image.Rotate -= 90
         If P_image.Rotate < 0 Then P_image.Rotate += 360
@@ -406,7 +406,7 @@ Partial Public Class MainForm
             ' A selection as large as the dialog's picture in both directions counts as no crop,
             ' and the uncropped picture is kept.
             If F_Crop.XX2 - F_Crop.XX1 < F_Crop.PictureBoxIn.Image.Width Or F_Crop.YY2 - F_Crop.YY1 < F_Crop.PictureBoxIn.Image.Height Then
-                P_image.ImageOut = Face_Jalratra.DalleRo.CropImage(F_Crop.PictureBoxIn.Image, F_Crop.XX1, F_Crop.XX2, F_Crop.YY1, F_Crop.YY2)
+                P_image.ImageOut = CropImage(F_Crop.PictureBoxIn.Image, F_Crop.XX1, F_Crop.XX2, F_Crop.YY1, F_Crop.YY2)
                 P_image.Croped = True
                 ButtonView.Enabled = True
             Else

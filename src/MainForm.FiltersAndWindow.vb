@@ -516,8 +516,8 @@ Partial Public Class MainForm
         OpenFileDialog.Filter = UIResMgr.GetString("OpenFileType") & "(*.BMP;*.JPG;*.JPEG;*.GIF;*.PNG;*.TIFF)|*.BMP;*.JPG;*.JPEG;*.GIF;*.png;*.tiff;*.tif"
         ' VB compares a Nothing string as equal to "", so both an unset and an empty path leave
         ' InitialDirectory at its default.
-        If CType(OpenFilePath, String) <> "" And Not OpenFilePath Is Nothing Then
-            OpenFileDialog.InitialDirectory = CType(OpenFilePath, String)
+        If OpenFilePath <> "" And Not OpenFilePath Is Nothing Then
+            OpenFileDialog.InitialDirectory = OpenFilePath
         End If
 
         OpenFileDialog.FilterIndex = 1

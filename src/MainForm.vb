@@ -32,7 +32,7 @@ Partial Public Class MainForm
     ''' it finds.
     ''' </summary>
     Dim ComponentResources As New Resources.ResourceManager(GetType(MainForm))
-    Private P_image As Face_Jalratra.DalleRo.Face_Jalratra.T_Image
+    Private P_image As T_Image
 #End Region
 
 #Region "主窗体事件"
