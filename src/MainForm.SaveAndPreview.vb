@@ -181,7 +181,6 @@ Partial Public Class MainForm
                 ' template for the two stamps. Id, Value, Type and Len are all set again before
                 ' each SetPropertyItem call.
                 Dim SaveExifItem As Drawing.Imaging.PropertyItem = P_image.PropertyItems(0)
-                Dim appReader As New System.Configuration.AppSettingsReader
                 ' EXIF tag 305 (Software) and then 306 (DateTime), both written as type 2, ASCII.
                 ' Len must equal the byte count of Value.
                 SaveExifItem.Id = 305
