@@ -421,9 +421,7 @@ Partial Public Class MainForm
                         End If
                         ColorRGB = ColorYUVToRGB(ColorYUV)
                         R = ColorRGB.R
-                        ColorRGB = ColorYUVToRGB(ColorYUV)
                         G = ColorRGB.G
-                        ColorRGB = ColorYUVToRGB(ColorYUV)
                         B = ColorRGB.B
                     End If
                 End If
