@@ -18,7 +18,6 @@ Partial Public Class MainForm
 
 #Region "全局变量声明"
     Dim OpenFilePath, SaveFilePath As String '缓存最后使用的路径
-    Dim WindowsWidth, WindowsHight As String '缓存最后窗体大小
     Friend CMDOpenFileName As String
     Friend IsActived As Boolean
     Friend StartTime As DateTime '缓存软件启动时间
@@ -124,9 +123,9 @@ Partial Public Class MainForm
 #End Region
 #Region "常量定义"
     'Gaussian
-    Private Const t_Pi_In_275 As Double = 0.011423973285781066 '幻数表
-    Private Const t_Pi_In_295 As Double = 0.010649466622338281
+    Private Const t_Pi_In_275 As Double = Math.PI / 275 '幻数表
+    Private Const t_Pi_In_295 As Double = Math.PI / 295
     'USM
-    Private Const t_Pi_In_100 As Double = 0.031415926535897934
+    Private Const t_Pi_In_100 As Double = Math.PI / 100
 #End Region
 End Class
