@@ -104,7 +104,6 @@ Public Class CropForm
 
       For i As Integer = 0 To WHName.Length - 1
          ComboBoxSize.Items.Add(WHName(i))
-         ComboBoxSize.DisplayMember = 1
       Next
       ' Setting the index raises SelectedIndexChanged. That handler sets NewWidth and NewHeight to
       ' the full preview before any drag uses them.
@@ -262,7 +261,7 @@ Public Class CropForm
       End If
    End Sub
 
-   Private Sub Splittert_MouseUp(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles SplitterT.MouseUp
+   Private Sub SplitterT_MouseUp(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles SplitterT.MouseUp
       Dim n As Int32 = ComboBoxSize.SelectedIndex
       If n > 0 Then
          If b2 - b1 < NewHeight Then
@@ -289,23 +288,23 @@ Public Class CropForm
    End Sub
 
    Private Sub CropForm_KeyDown(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyEventArgs) Handles Me.KeyDown
-      ' KeyPreview is on, so the form sees these keys first. Key codes 96 to 105 are NumPad0 to
-      ' NumPad9, 77 is M and 80 is P. Ctrl makes each arrow step 10 instead of 1.
+      ' KeyPreview is on, so the form sees these keys first. Ctrl makes each arrow step 10 instead
+      ' of 1.
       If e.Control Then
-         If e.KeyCode = 77 And Button3.Enabled = True Then Button3_Click(sender, e) '最大 10步
-         If e.KeyCode = 102 Then CropMoveRight(10)
-         If e.KeyCode = 100 Then CropMoveLeft(10)
-         If e.KeyCode = 104 Then CropMoveUp(10)
-         If e.KeyCode = 98 Then CropMoveDown(10)
+         If e.KeyCode = Keys.M And Button3.Enabled = True Then Button3_Click(sender, e) '最大 10步
+         If e.KeyCode = Keys.NumPad6 Then CropMoveRight(10)
+         If e.KeyCode = Keys.NumPad4 Then CropMoveLeft(10)
+         If e.KeyCode = Keys.NumPad8 Then CropMoveUp(10)
+         If e.KeyCode = Keys.NumPad2 Then CropMoveDown(10)
       Else
-         If e.KeyCode = 102 Then CropMoveRight(1)      '键盘对中间三个键的移动操作
-         If e.KeyCode = 100 Then CropMoveLeft(1)
-         If e.KeyCode = 104 Then CropMoveUp(1)
-         If e.KeyCode = 98 Then CropMoveDown(1)
+         If e.KeyCode = Keys.NumPad6 Then CropMoveRight(1)      '键盘对中间三个键的移动操作
+         If e.KeyCode = Keys.NumPad4 Then CropMoveLeft(1)
+         If e.KeyCode = Keys.NumPad8 Then CropMoveUp(1)
+         If e.KeyCode = Keys.NumPad2 Then CropMoveDown(1)
          ' NumPad9, 7, 1 and 3 shift the box diagonally by 5 (up-right, up-left, down-left and
          ' down-right). Opposite splitters move by equal and opposite amounts, so the box keeps
          ' its size.
-         If e.KeyCode = 105 Then '键盘操作，两边同时移动，每步5
+         If e.KeyCode = Keys.NumPad9 Then '键盘操作，两边同时移动，每步5
             If SplitterR.SplitPosition > SplitterR.MinSize Then
                SplitterR.SplitPosition -= 5
                SplitterL.SplitPosition += 5
@@ -315,7 +314,7 @@ Public Class CropForm
                SplitterB.SplitPosition += 5
             End If
          End If
-         If e.KeyCode = 103 Then '键盘操作，两边同时移动，每步5
+         If e.KeyCode = Keys.NumPad7 Then '键盘操作，两边同时移动，每步5
             If SplitterL.SplitPosition > SplitterL.MinSize Then
                SplitterL.SplitPosition -= 5
                SplitterR.SplitPosition += 5
@@ -325,7 +324,7 @@ Public Class CropForm
                SplitterB.SplitPosition += 5
             End If
          End If
-         If e.KeyCode = 97 Then '键盘操作，两边同时移动，每步5
+         If e.KeyCode = Keys.NumPad1 Then '键盘操作，两边同时移动，每步5
             If SplitterL.SplitPosition > SplitterL.MinSize Then
                SplitterL.SplitPosition -= 5
                SplitterR.SplitPosition += 5
@@ -335,7 +334,7 @@ Public Class CropForm
                SplitterT.SplitPosition += 5
             End If
          End If
-         If e.KeyCode = 99 Then '键盘操作，两边同时移动，每步5
+         If e.KeyCode = Keys.NumPad3 Then '键盘操作，两边同时移动，每步5
             If SplitterB.SplitPosition > SplitterB.MinSize Then
                SplitterB.SplitPosition -= 5
                SplitterT.SplitPosition += 5
@@ -345,9 +344,9 @@ Public Class CropForm
                SplitterL.SplitPosition += 5
             End If
          End If
-         If e.KeyCode = 96 And Button3.Enabled = True Then Button3_Click(sender, e)  '还原
+         If e.KeyCode = Keys.NumPad0 And Button3.Enabled = True Then Button3_Click(sender, e)  '还原
          ' NumPad5 or P steps to the next preset, wrapping back to "unlocked" after the last one.
-         If e.KeyCode = 101 Or (e.KeyCode = 80 And ComboBoxSize.Enabled = True) Then  'P键
+         If e.KeyCode = Keys.NumPad5 Or (e.KeyCode = Keys.P And ComboBoxSize.Enabled = True) Then  'P键
             If ComboBoxSize.Items.Count > ComboBoxSize.SelectedIndex + 1 Then
                ComboBoxSize.SelectedIndex += 1
             Else
@@ -414,15 +413,15 @@ Public Class CropForm
       Dim n As Int32 = ComboBoxSize.SelectedIndex
       Dim DefaultWidth As Integer = PictureBoxIn.Image.Width
       Dim DefaultHeight As Integer = PictureBoxIn.Image.Height
-      Dim xX As Double = PictureBoxIn.Image.Width / PictureBoxIn.Image.Height
+      Dim ImageRatio As Double = PictureBoxIn.Image.Width / PictureBoxIn.Image.Height
       NewWidth = PictureBoxIn.Image.Width  '计算显示部分
       NewHeight = PictureBoxIn.Image.Height
       If n > 0 Then
          ' An exact Double comparison. A ratio that is only close to the preview's still goes
          ' through one of the branches below.
-         If xX = WHValue(n) Then '宽高比例相同，只需点一下按钮就可以了
+         If ImageRatio = WHValue(n) Then '宽高比例相同，只需点一下按钮就可以了
             Button3_Click(sender, e)
-         ElseIf xX < WHValue(n) Then
+         ElseIf ImageRatio < WHValue(n) Then
             With SplitterR
                .SplitPosition = .MinSize
             End With
