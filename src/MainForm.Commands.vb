@@ -323,20 +323,20 @@ Partial Public Class MainForm
                 ProgressBarView.Visible = True
                 LabelProcess.Text = UIResMgr.GetString("MainFormReprocess")
                 LabelProcess.Refresh()
-                Dim P As T_ImageProcess
+                Dim ImageProcess As T_ImageProcess
                 ' Ev comes from the image state, not from a control, because no control sets it
                 ' here.
-                P.Ev = P_image.Ev
-                P.WhiteBalance = P_image.WhiteBalance
-                P.SkinLevel = P_image.SkinLevel
-                P.CleanHighLight = P_image.CleanHighLight
-                P.KeepPore = P_image.KeepPore
-                P.CleanPoint = P_image.CleanPoint
-                P.BlurLevel = P_image.BlurLevel
-                P.BeginFilterLevel = P_image.BeginFilterLevel
-                P.FilterLevel = P_image.FilterLevel
-                P.SharpLevel = P_image.SharpLevel
-                F_Crop.PictureBoxIn.Image = ImageColor(ImageResize(P_image.ImageSourceSmall, 500, 500, False, System.Drawing.Drawing2D.InterpolationMode.HighQualityBicubic), P, True)
+                ImageProcess.Ev = P_image.Ev
+                ImageProcess.WhiteBalance = P_image.WhiteBalance
+                ImageProcess.SkinLevel = P_image.SkinLevel
+                ImageProcess.CleanHighLight = P_image.CleanHighLight
+                ImageProcess.KeepPore = P_image.KeepPore
+                ImageProcess.CleanPoint = P_image.CleanPoint
+                ImageProcess.BlurLevel = P_image.BlurLevel
+                ImageProcess.BeginFilterLevel = P_image.BeginFilterLevel
+                ImageProcess.FilterLevel = P_image.FilterLevel
+                ImageProcess.SharpLevel = P_image.SharpLevel
+                F_Crop.PictureBoxIn.Image = ImageColor(ImageResize(P_image.ImageSourceSmall, 500, 500, False, System.Drawing.Drawing2D.InterpolationMode.HighQualityBicubic), ImageProcess, True)
                 ProgressBarView.Visible = False
                 ProgressBarView.Value = 0
                 LabelProcess.Text = ""

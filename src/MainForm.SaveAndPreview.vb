@@ -26,7 +26,7 @@ Partial Public Class MainForm
             PerView()
         End If
     End Sub
-    Private Sub PictureBoxMain_MouseWheel1(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles Panel1.MouseWheel, PictureBoxMain.MouseWheel
+    Private Sub PictureBoxMain_MouseWheel(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles Panel1.MouseWheel, PictureBoxMain.MouseWheel
         ' The zoom buttons' Enabled state doubles as the zoom limits for the wheel.
         If e.Delta > 0 And ButtonZoomIn.Enabled Then
             ZoomIn()
@@ -68,7 +68,7 @@ Partial Public Class MainForm
         SaveFileDialog.FileName = DalleRo.Face_Jalratra.GetFileNameInfo(P_image.SourceFileName).FileName & "_FB"
         If SaveFileDialog.ShowDialog = Windows.Forms.DialogResult.OK And SaveFileDialog.FileName <> "" Then
             Dim SaveExif As Boolean = False
-            Dim myp As New Drawing.Imaging.EncoderParameters(1)
+            Dim EncoderParams As New Drawing.Imaging.EncoderParameters(1)
             Dim mySaveOption As New SaveOptionFrom
             mySaveOption.FileType = SaveFileDialog.FilterIndex
             ' The keep-EXIF option is offered and ticked only when the source has more than two
@@ -89,10 +89,10 @@ Partial Public Class MainForm
                     Select Case SaveFileDialog.FilterIndex
                         'jpg 
                         Case 1
-                            myp.Param(0) = New Drawing.Imaging.EncoderParameter(Drawing.Imaging.Encoder.Quality, mySaveOption.TrackBar1.Value)
+                            EncoderParams.Param(0) = New Drawing.Imaging.EncoderParameter(Drawing.Imaging.Encoder.Quality, mySaveOption.TrackBar1.Value)
                             'tiff
                         Case 2
-                            myp.Param(0) = New Drawing.Imaging.EncoderParameter(Drawing.Imaging.Encoder.ColorDepth, 24)
+                            EncoderParams.Param(0) = New Drawing.Imaging.EncoderParameter(Drawing.Imaging.Encoder.ColorDepth, 24)
                             'png
                         Case 3
                             'bmp
@@ -110,7 +110,7 @@ Partial Public Class MainForm
 
             ' TIFF skips the option dialog, so its 24-bit colour depth is set here.
             If SaveFileDialog.FilterIndex = 2 Then
-                myp.Param(0) = New Drawing.Imaging.EncoderParameter(Drawing.Imaging.Encoder.ColorDepth, 24)
+                EncoderParams.Param(0) = New Drawing.Imaging.EncoderParameter(Drawing.Imaging.Encoder.ColorDepth, 24)
             End If
             mySaveOption.Close()
             mySaveOption.Dispose()
@@ -122,7 +122,7 @@ Partial Public Class MainForm
             ' Forces a repaint so the wait cursor and saving label show before the save blocks the
             ' UI thread.
             Me.Refresh()
-            SaveImage(SaveFileDialog.FileName, SaveFileDialog.FilterIndex, myp, SaveExif)
+            SaveImage(SaveFileDialog.FileName, SaveFileDialog.FilterIndex, EncoderParams, SaveExif)
             SaveFilePath = DalleRo.Face_Jalratra.GetFileNameInfo(SaveFileDialog.FileName).Path
             ProgressBarView.Visible = False
             ProgressBarView.Value = 0
@@ -132,7 +132,7 @@ Partial Public Class MainForm
     End Sub
 
 
-    Private Sub SaveImage(ByVal FileName As String, ByVal TypeIndex As Integer, ByVal myp As Drawing.Imaging.EncoderParameters, ByVal SaveExif As Boolean)
+    Private Sub SaveImage(ByVal FileName As String, ByVal TypeIndex As Integer, ByVal EncoderParams As Drawing.Imaging.EncoderParameters, ByVal SaveExif As Boolean)
         ' Saving needs both flags; the method returns before anything is written.
         If Not (RegForm.IsActivation And IsActived) Then
             MessageBox.Show(UIResMgr.GetString("MainFormActiveSave"), UIResMgr.GetString("T_Error"), MessageBoxButtons.OK, MessageBoxIcon.Exclamation)
@@ -205,44 +205,44 @@ Partial Public Class MainForm
             Next
         End If
 
-        Dim TempFile As System.IO.FileStream = Nothing
+        Dim OutFile As System.IO.FileStream = Nothing
         Try
             ' FileMode.Create truncates a file that already exists at this path.
-            TempFile = New System.IO.FileStream(FileName, IO.FileMode.Create)
+            OutFile = New System.IO.FileStream(FileName, IO.FileMode.Create)
 
             Select Case TypeIndex
                 Case 1
-                    Dim aEncodersE() As System.Drawing.Imaging.ImageCodecInfo
-                    aEncodersE = System.Drawing.Imaging.ImageCodecInfo.GetImageEncoders()
-                    Dim x As System.Drawing.Imaging.ImageCodecInfo
-                    For Each x In aEncodersE
-                        ' The encoder is picked by MIME type, so the quality or depth in myp
-                        ' reaches it; PNG and BMP below ignore myp.
-                        If x.MimeType = "image/jpeg" Then
-                            OutImage.Save(TempFile, x, myp)
+                    Dim Encoders() As System.Drawing.Imaging.ImageCodecInfo
+                    Encoders = System.Drawing.Imaging.ImageCodecInfo.GetImageEncoders()
+                    Dim Codec As System.Drawing.Imaging.ImageCodecInfo
+                    For Each Codec In Encoders
+                        ' The encoder is picked by MIME type, so the quality or depth in
+                        ' EncoderParams reaches it; PNG and BMP below ignore EncoderParams.
+                        If Codec.MimeType = "image/jpeg" Then
+                            OutImage.Save(OutFile, Codec, EncoderParams)
                             Exit For
                         End If
                     Next
                 Case 2
-                    Dim aEncodersE() As System.Drawing.Imaging.ImageCodecInfo
-                    aEncodersE = System.Drawing.Imaging.ImageCodecInfo.GetImageEncoders()
-                    Dim x As System.Drawing.Imaging.ImageCodecInfo
-                    For Each x In aEncodersE
-                        If x.MimeType = "image/tiff" Then
-                            OutImage.Save(TempFile, x, myp)
+                    Dim Encoders() As System.Drawing.Imaging.ImageCodecInfo
+                    Encoders = System.Drawing.Imaging.ImageCodecInfo.GetImageEncoders()
+                    Dim Codec As System.Drawing.Imaging.ImageCodecInfo
+                    For Each Codec In Encoders
+                        If Codec.MimeType = "image/tiff" Then
+                            OutImage.Save(OutFile, Codec, EncoderParams)
                             Exit For
                         End If
                     Next
                 Case 3
-                    OutImage.Save(TempFile, System.Drawing.Imaging.ImageFormat.Png)
+                    OutImage.Save(OutFile, System.Drawing.Imaging.ImageFormat.Png)
                 Case 4
-                    OutImage.Save(TempFile, System.Drawing.Imaging.ImageFormat.Bmp)
+                    OutImage.Save(OutFile, System.Drawing.Imaging.ImageFormat.Bmp)
             End Select
-            TempFile.Close()
+            OutFile.Close()
             OutImage.Dispose()
             OutImage = Nothing
         Catch
-            If Not TempFile Is Nothing Then TempFile.Close()
+            If Not OutFile Is Nothing Then OutFile.Close()
             OutImage.Dispose()
             MessageBox.Show(UIResMgr.GetString("MainFormSaveErr") & FileName, UIResMgr.GetString("T_Error"), MessageBoxButtons.OK, MessageBoxIcon.Error)
         End Try
@@ -291,28 +291,28 @@ Partial Public Class MainForm
 
 
     Private Sub PerViewProcess()
-        Dim myP As DalleRo.Face_Jalratra.T_ImageProcess
+        Dim ImageProcess As DalleRo.Face_Jalratra.T_ImageProcess
         If Not P_image.ImageSmall Is Nothing Then
 
-            myP.WhiteBalance = TrackBarWhiteBalance.Value
-            myP.SkinLevel = TrackBarSkinLevel.Value
-            myP.CleanHighLight = CheckBoxCleanHighLight.Checked
-            myP.CleanPoint = CheckBoxCleanPoint.Checked
+            ImageProcess.WhiteBalance = TrackBarWhiteBalance.Value
+            ImageProcess.SkinLevel = TrackBarSkinLevel.Value
+            ImageProcess.CleanHighLight = CheckBoxCleanHighLight.Checked
+            ImageProcess.CleanPoint = CheckBoxCleanPoint.Checked
             ' The blur passed on is three times the slider value; a slider value of 4 gives 12.
-            myP.BlurLevel = TrackBarBlurLevel.Value * 3
-            myP.FilterLevel = TrackBarFilter.Value
-            myP.BeginFilterLevel = myP.FilterLevel
-            myP.SharpLevel = TrackBarSharp.Value
+            ImageProcess.BlurLevel = TrackBarBlurLevel.Value * 3
+            ImageProcess.FilterLevel = TrackBarFilter.Value
+            ImageProcess.BeginFilterLevel = ImageProcess.FilterLevel
+            ImageProcess.SharpLevel = TrackBarSharp.Value
             ' KeepPore counts only while its checkbox is enabled; otherwise it is forced off.
             If CheckBoxKeepPore.Enabled Then
-                myP.KeepPore = CheckBoxKeepPore.Checked
+                ImageProcess.KeepPore = CheckBoxKeepPore.Checked
             Else
-                myP.KeepPore = False
+                ImageProcess.KeepPore = False
             End If
 
 
             Dim PerViewOld As Image = PictureBoxPerview.Image
-            PictureBoxPerview.Image = ImageColor(P_image.ImageSmall, myP, False)
+            PictureBoxPerview.Image = ImageColor(P_image.ImageSmall, ImageProcess, False)
             If Not PerViewOld Is Nothing And Not PerViewOld Is P_image.ImageSmall Then PerViewOld.Dispose()
             LabelProcess.Text = ""
             PictureBoxPerview.Visible = True
@@ -374,10 +374,9 @@ Partial Public Class MainForm
     End Sub
 
     ''' <summary>
-    ''' Despite its name, this runs on MouseDown; a right click redraws the preview at its current
-    ''' place.
+    ''' A right click redraws the preview at its current place.
     ''' </summary>
-    Private Sub PictureBoxMain_MouseUp(ByVal sender As System.Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles PictureBoxMain.MouseDown
+    Private Sub PictureBoxMain_MouseDown(ByVal sender As System.Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles PictureBoxMain.MouseDown
         If e.Button = MouseButtons.Right Then
             PerView()
         End If
