@@ -597,13 +597,12 @@ Partial Public Class MainForm
             Dim FNI As T_FileNameInfo
             Dim FileExt As String
             Dim File As String = ""
-            ' Only the first file with a supported extension is opened; setting i to files.Length
-            ' ends the loop.
+            ' Only the first file with a supported extension is opened.
             For i = 0 To files.Length - 1
                 FNI = GetFileNameInfo(files(i))
                 FileExt = LCase(FNI.FileExt)
                 If FileExt = "jpg" Or FileExt = "tif" Or FileExt = "jpeg" Or FileExt = "bmp" Or FileExt = "gif" Or FileExt = "png" Or FileExt = "tiff" Then
-                    File = files(i) : i = files.Length
+                    File = files(i) : Exit For
                 End If
             Next
             OpenFileName(File)

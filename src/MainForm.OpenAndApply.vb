@@ -200,7 +200,6 @@ Partial Public Class MainForm
         CheckBoxPerView.Enabled = False
         CheckBoxPerView.Checked = False
 
-        P_image.WhiteBalance = 0
         P_image.Ev = 0
         P_image.AfterEffect = False
 
@@ -347,12 +346,11 @@ Partial Public Class MainForm
         Dim Distance As Double
         Dim Iw, Ih As Integer
         Iw = bm_out.Width : Ih = bm_out.Height
-        Dim SourceHeight, SourceWidth, PoreLevel As Integer
+        Dim PoreLevel As Integer
         Dim SharpLevel, SkinLevel As Single
         ' A slider value of 15 maps to 1.0, and the sign selects the direction of the shift.
         Dim WhiteBalance As Double = ImageProcess.WhiteBalance / 15
         SkinLevel = CSng(ImageProcess.SkinLevel / 3)
-        SourceWidth = bm_source.Width : SourceHeight = bm_source.Height
         SharpLevel = ImageProcess.SharpLevel
         PoreLevel = 0
         If ImageProcess.KeepPore = True Then
